@@ -1,0 +1,390 @@
+Module NorverelProxyList
+
+    'Create Regex String for Norverel
+    Private NorverelRegexString As String
+
+    'Load Strings from Resources
+    Private NorverelQuery
+    Public Sub GetDataFromRes() 'Load Countries' coordinates from Resources
+        Dim resName As String = "World_Map_Coordinates"
+        Dim resText As String = My.Resources.ResourceManager.GetObject(resName)
+        ' AppendText adds to what is already there, so a second call re-reads the earlier lines
+        ' and lists the countries twice.
+        Form1.RichTextBox111.AppendText(resText)
+        ' The array holds 1001 columns, so a resource of more than 1001 lines throws. Each line
+        ' must hold a "|", or index 1 throws.
+        NorverelArrayLength = Form1.RichTextBox111.Lines.Count()
+        For i = 0 To NorverelArrayLength - 1
+            NorverelQuery = Form1.RichTextBox111.Lines(i).Split("|")
+            NorverelCountry(0, i) = NorverelQuery(0)
+            NorverelCountry(1, i) = NorverelQuery(1)
+            Form1.CheckedListBox1.Items.Add(NorverelCountry(0, i))
+        Next
+    End Sub
+
+    'Declare Coordinates
+    Private NorverelArrayLength As Integer
+    Dim NorverelCountry(10, 1000) As String 'Legth of Base Coordinates
+
+
+    'Norverel Scripts
+    Public Sub NorverelProxyScraper()
+        Form1.ProgressBar1.Minimum = 0
+        Form1.ProgressBar1.Maximum = 100
+        ' Order matters. The regex must exist before extraction uses it, and extraction reads the
+        ' file the scrape step writes.
+        NorverelStartText()
+        NorverelCreateRegexVariable()
+        NorverelScrapeWebsite()
+        NorverelExtractFromFile()
+        NorverelEndText()
+        Form1.ProgressBar1.Value = 100
+    End Sub
+
+    Public Sub NorverelClean()
+        ' The scraper passes page text through the clipboard, so it is cleared together with the
+        ' text boxes.
+        Clipboard.Clear()
+        Form1.RichTextBox1.Clear()
+        Form1.RichTextBox2.Clear()
+        Form1.RichTextBox3.Clear()
+        Form1.RichTextBox4.Clear()
+        Form1.RichTextBox5.Clear()
+        Form1.RichTextBox7.Clear()
+    End Sub
+
+    Public Sub NorverelCreateRegexVariable()
+        'Add selected Countries as a REGEX String
+        NorverelRegexString = "(\b("
+        Dim NorverelSelectedCountry
+        For Each NorverelSelectedCountry In Form1.CheckedListBox1.CheckedItems
+            NorverelRegexString = NorverelRegexString + NorverelSelectedCountry.ToString + "|"
+        Next
+        ' The closing "Norverel" alternative keeps the pattern valid when nothing is ticked, giving
+        ' (\b(Norverel)\b). Without it the trailing "|" would leave an empty alternative that
+        ' matches at every word boundary, so every line would pass the country test. With two
+        ' ticks it reads (\b(France|Spain|Norverel)\b).
+        NorverelRegexString = NorverelRegexString + "Norverel)\b)"
+    End Sub
+
+    Public Sub NorverelStartText()
+        Form1.RichTextBox6.SelectionFont = New Font("Tahoma", 9, FontStyle.Regular)
+        Form1.RichTextBox6.SelectionColor = System.Drawing.Color.Red
+        ' {0:F} gives the full date and long time of the current culture.
+        Form1.RichTextBox6.AppendText("Trying to connect to Proxies at: " + String.Format("{0:F}", DateTime.Now) + Environment.NewLine)
+        Form1.RichTextBox6.Refresh()
+        Form1.RichTextBox3.SelectionFont = New Font("Arial Bold", 11, FontStyle.Bold)
+        Form1.RichTextBox3.SelectionColor = System.Drawing.Color.Tomato
+        Form1.RichTextBox3.AppendText("** Started Proxies Scraping;" + Environment.NewLine)
+        Form1.RichTextBox3.SelectionFont = New Font("Arial Bold", 11, FontStyle.Bold)
+        Form1.RichTextBox3.SelectionColor = System.Drawing.Color.FromArgb(34, 139, 34)
+        Form1.RichTextBox3.AppendText("  (Started at: " + String.Format("{0:F}", DateTime.Now) + ")")
+        Form1.RichTextBox3.AppendText(Environment.NewLine)
+    End Sub
+
+    Public Sub NorverelScrapeWebsite()
+        'Link list to scrape
+        Dim NorverelStrArray(29) As String
+        NorverelStrArray(0) = "http://samair.ru/proxy/type-01.htm"
+        NorverelStrArray(1) = "http://samair.ru/proxy/type-12.htm"
+        NorverelStrArray(2) = "http://samair.ru/proxy/type-23.htm"
+        NorverelStrArray(3) = "http://samair.ru/proxy/type-34.htm"
+        NorverelStrArray(4) = "http://samair.ru/proxy/type-45.htm"
+        NorverelStrArray(5) = "http://samair.ru/proxy/type-56.htm"
+        NorverelStrArray(6) = "http://samair.ru/proxy/type-67.htm"
+        NorverelStrArray(7) = "http://samair.ru/proxy/type-78.htm"
+        NorverelStrArray(8) = "http://samair.ru/proxy/type-89.htm"
+        NorverelStrArray(9) = "http://samair.ru/proxy/type-10.htm"
+        NorverelStrArray(10) = "http://samair.ru/proxy/type-11.htm"
+        NorverelStrArray(11) = "http://samair.ru/proxy/type-12.htm"
+        NorverelStrArray(12) = "http://samair.ru/proxy/type-13.htm"
+        NorverelStrArray(13) = "http://samair.ru/proxy/type-14.htm"
+        NorverelStrArray(14) = "http://samair.ru/proxy/type-15.htm"
+        NorverelStrArray(15) = "http://samair.ru/proxy/type-16.htm"
+        NorverelStrArray(16) = "http://samair.ru/proxy/type-17.htm"
+        NorverelStrArray(17) = "http://samair.ru/proxy/type-18.htm"
+        NorverelStrArray(18) = "http://samair.ru/proxy/type-19.htm"
+        NorverelStrArray(19) = "http://samair.ru/proxy/type-20.htm"
+        NorverelStrArray(20) = "http://samair.ru/proxy/type-21.htm"
+        NorverelStrArray(21) = "http://samair.ru/proxy/type-22.htm"
+        NorverelStrArray(22) = "http://samair.ru/proxy/type-23.htm"
+        NorverelStrArray(23) = "http://samair.ru/proxy/type-24.htm"
+        NorverelStrArray(24) = "http://samair.ru/proxy/type-25.htm"
+        NorverelStrArray(25) = "http://samair.ru/proxy/type-26.htm"
+        NorverelStrArray(26) = "http://samair.ru/proxy/type-27.htm"
+        NorverelStrArray(27) = "http://samair.ru/proxy/type-28.htm"
+        NorverelStrArray(28) = "http://samair.ru/proxy/type-29.htm"
+        NorverelStrArray(29) = "http://samair.ru/proxy/type-30.htm"
+
+        Dim upperBound As Integer = NorverelStrArray.Length() - 1
+        Dim divider = 6
+        For i = 0 To upperBound
+            Dim result As Double = CDbl(i) / CDbl(divider)
+            Dim intResult As Integer? = i / divider
+            Dim dblResult As Double? = intResult
+            ' VB "/" divides as floating point and the Integer? assignment rounds, so this is true
+            ' only when i is a multiple of 6. For i = 0 to 29 that is 0, 6, 12, 18 and 24, five
+            ' calls in all.
+            Dim isTick As Boolean? = (result = dblResult)
+            If isTick = True Then
+                'It's a multiple
+                NorverelNavigate.StartNorverelNavigate()
+            End If
+
+            'ProgressBar
+            Form1.RichTextBox6.AppendText("Holy SEO Proxy Scraper is checking List : " + CStr(i + 1) + Environment.NewLine)
+            Form1.RichTextBox6.ScrollToCaret()
+            Form1.WebBrowser1.Navigate(NorverelStrArray(i))
+            ' DoEvents lets the browser process its messages so ReadyState can reach Complete. The
+            ' UI thread waits here until it does.
+            While Form1.WebBrowser1.ReadyState <> WebBrowserReadyState.Complete
+                Application.DoEvents()
+            End While
+
+            'Scrape the web page and fetch Proxies to Richtextbox1
+            Form1.WebBrowser1.Document.ExecCommand("SelectAll", True, VariantType.Null)
+            Form1.WebBrowser1.Document.ExecCommand("Copy", True, VariantType.Null)
+            Form1.RichTextBox1.Text = Clipboard.GetText
+
+            'Add to Richtextbox4
+            Form1.RichTextBox4.AppendText(Form1.RichTextBox1.Text)
+
+            'ProgressBar
+            If Form1.ProgressBar1.Value < 95 Then
+                ' Value goes up in steps of 5 and wraps back to 5 at 95, so it never passes
+                ' Maximum. A value above Maximum would throw.
+                Form1.ProgressBar1.Value += 5
+            Else
+                Form1.ProgressBar1.Value = 5
+            End If
+        Next
+        'Scraping from Web Ended; -> Extraction started;
+        Form1.RichTextBox6.SelectionFont = New Font("Arial Bold", 9, FontStyle.Bold)
+        Form1.RichTextBox6.SelectionColor = System.Drawing.Color.Black
+        Form1.RichTextBox6.AppendText("Holy SEO Proxy Scraper has finished scraping and started extracting proxies;" + Environment.NewLine + "Wait Please... This may take a few moments..." + Environment.NewLine)
+        Form1.RichTextBox6.ScrollToCaret()
+
+        ' A timestamp starts the saved text. It holds no dotted address, so it is never taken as a
+        ' proxy.
+        Form1.RichTextBox1.Text = DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss")
+        Form1.RichTextBox1.AppendText(Form1.RichTextBox4.Text)
+        Form1.RichTextBox4.Clear()
+
+        'Save Contents to File (NorverelFile_IN.dat) Part1
+        Dim NorverelFile_IN As String = Application.ExecutablePath
+        ' Everything up to the last backslash is kept, so files sit beside the program.
+        ' "folder\Tool.exe" gives "folder\NorverelFile_IN.dat".
+        Dim NorverelFile_Remove As Integer = NorverelFile_IN.LastIndexOf("\") + 1
+        Dim NorverelInName As String = NorverelFile_IN.Remove(NorverelFile_Remove) + "NorverelFile_IN.dat"
+        ' False overwrites the file instead of appending.
+        Dim NorverelOutInFile As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(NorverelInName, False)
+        NorverelOutInFile.WriteLine(Form1.RichTextBox1.Text)
+        NorverelOutInFile.Close()
+    End Sub
+
+    Public Sub NorverelExtractFromFile()
+        'Extract Proxies from file
+        Dim NorverelInName = Application.ExecutablePath.Remove(Application.ExecutablePath.LastIndexOf("\") + 1) + "NorverelFile_IN.dat"
+        If System.IO.File.Exists(NorverelInName) = True Then
+            Dim NorverelReadContents As String = My.Computer.FileSystem.ReadAllText(NorverelInName)
+            Form1.RichTextBox1.Text = NorverelReadContents
+        Else
+            MessageBox.Show("       The file (NorverelFile_IN.dat) is missing;" + Environment.NewLine + "       Please add the file that contain Proxies, title it (NorverelFile.dat)," + Environment.NewLine + "       and run the Software again.", "Norverel Error Message", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Application.Exit()
+        End If
+
+        Form1.RichTextBox1.Text = Form1.RichTextBox1.Text.Replace(":", "|")
+        Form1.RichTextBox1.Text = Form1.RichTextBox1.Text.Replace("1 ", "1|")
+        Form1.RichTextBox1.Text = Form1.RichTextBox1.Text.Replace("2 ", "2|")
+        Form1.RichTextBox1.Text = Form1.RichTextBox1.Text.Replace("3 ", "3|")
+        Form1.RichTextBox1.Text = Form1.RichTextBox1.Text.Replace("4 ", "4|")
+        Form1.RichTextBox1.Text = Form1.RichTextBox1.Text.Replace("5 ", "5|")
+        Form1.RichTextBox1.Text = Form1.RichTextBox1.Text.Replace("6 ", "6|")
+        Form1.RichTextBox1.Text = Form1.RichTextBox1.Text.Replace("7 ", "7|")
+        Form1.RichTextBox1.Text = Form1.RichTextBox1.Text.Replace("8 ", "8|")
+        Form1.RichTextBox1.Text = Form1.RichTextBox1.Text.Replace("9 ", "9|")
+        Form1.RichTextBox1.Text = Form1.RichTextBox1.Text.Replace("0 ", "0|")
+
+        Form1.RichTextBox6.SelectionFont = New Font("Arial Bold", 9, FontStyle.Bold)
+        Form1.RichTextBox6.SelectionColor = System.Drawing.Color.Red
+        Form1.RichTextBox6.AppendText("Calculating... Wait Please..." + Environment.NewLine)
+        Form1.RichTextBox6.ScrollToCaret()
+
+        Form1.RichTextBox1.Text = Form1.RichTextBox1.Text.Replace("flag", " ")
+        Form1.RichTextBox1.Text = Form1.RichTextBox1.Text.Replace(":", " ")
+        Form1.RichTextBox1.Text = Form1.RichTextBox1.Text.Replace("anonymous", " ")
+        Form1.RichTextBox1.Text = Form1.RichTextBox1.Text.Replace("anonymity", " ")
+        For i = 0 To Form1.RichTextBox1.Lines.Length() - 1
+            ' Any four groups of 1 to 3 digits count as an address, e.g. 999.1.1.1.
+            Dim IP = System.Text.RegularExpressions.Regex.Match(Form1.RichTextBox1.Lines(i), "[0-9]{1,3}\.[0-9]{1,3}\.[0-9]{1,3}\.[0-9]{1,3}", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            ' Only ports of 1 to 4 digits with a pipe on each side match.
+            Dim Port = System.Text.RegularExpressions.Regex.Match(Form1.RichTextBox1.Lines(i), "\|[0-9]{1,4}\|")
+            Dim Cont = System.Text.RegularExpressions.Regex.Match(Form1.RichTextBox1.Lines(i), NorverelRegexString, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            If IP.Success And Port.Success Then
+                Form1.RichTextBox2.SelectionColor = System.Drawing.Color.FromArgb(0, 0, 0)
+                Dim NorverelPort As String = Port.Value.Replace("|", "")
+                Dim Temp2 As String = IP.Value + ":" + NorverelPort + ":Norverel Anonymous"
+                If Cont.Success Then
+                    Dim CleanCont As String = Temp2.Replace("Norverel Anonymous", Cont.Value)
+                    Form1.RichTextBox2.AppendText(CleanCont + Environment.NewLine)
+                End If
+            End If
+
+            'ProgressBar
+            If Form1.ProgressBar1.Value < 100 Then
+                Form1.ProgressBar1.Value += 1
+            End If
+        Next
+
+        Form1.RichTextBox6.SelectionFont = New Font("Arial Bold", 9, FontStyle.Bold)
+        Form1.RichTextBox6.SelectionColor = System.Drawing.Color.Blue
+        Form1.RichTextBox6.AppendText("Summarizing Scraped Proxies... Wait Please..." + Environment.NewLine)
+        Form1.RichTextBox6.ScrollToCaret()
+
+        ' Trailing line breaks are trimmed so Lines has no empty last entry. An empty entry splits
+        ' into a single part, and reading parts 1 and 2 below would throw.
+        Form1.RichTextBox2.Text = Form1.RichTextBox2.Text.TrimEnd(vbCrLf, vbLf)
+
+        'Adding The Numbers to the Text
+        Dim Temp3 As String
+        Dim Index As Integer = 0
+        Form1.RichTextBox3.AppendText(Environment.NewLine)
+        For Each Temp3 In Form1.RichTextBox2.Lines
+            Index = Index + 1
+            Form1.RichTextBox3.SelectionFont = New Font("Arial", 9, FontStyle.Italic)
+            Form1.RichTextBox3.SelectionColor = System.Drawing.Color.FromArgb(184, 134, 11)
+            ' D4 pads the running number, so 7 shows as "0007".
+            Form1.RichTextBox3.AppendText(String.Format(Index.ToString("D4") + "---" + Temp3) + Environment.NewLine)
+
+            ' Each line here has the form ip:port:country, so the split gives three parts.
+            ' RichTextBox5 gets all three and RichTextBox7 only ip:port.
+            Dim NorverelTempText = (Temp3.Split(":"))
+
+            Dim NorverelText As String = NorverelTempText(0) + ":" + NorverelTempText(1) + ":" + NorverelTempText(2)
+            Form1.RichTextBox5.AppendText(NorverelText + Environment.NewLine)
+
+            Dim NorverelProxy As String = NorverelTempText(0) + ":" + NorverelTempText(1)
+            Form1.RichTextBox7.AppendText(NorverelProxy + Environment.NewLine)
+
+            Form1.RichTextBox3.ScrollToCaret()
+            Form1.RichTextBox5.ScrollToCaret()
+            Form1.RichTextBox7.ScrollToCaret()
+
+
+            'ProgressBar
+            If Form1.ProgressBar1.Value < 100 Then
+                Form1.ProgressBar1.Value += 1
+            End If
+        Next
+        Form1.RichTextBox3.AppendText(Environment.NewLine)
+
+        'Copy non-empty Proxy lines to Richtextbox4
+        Dim Counter As Integer = 0
+        Dim i2 As Integer = 0
+        For i2 = 0 To Form1.RichTextBox2.Lines.Length - 1
+            If Form1.RichTextBox2.Lines(i2).Length > 0 Then
+                ' Counter stays 0, so Right returns the whole line and non-empty lines are copied
+                ' unchanged.
+                Form1.RichTextBox4.AppendText(CStr(Right(Form1.RichTextBox2.Lines(i2), Form1.RichTextBox2.Lines(i2).Length - Counter)) + Environment.NewLine)
+            End If
+
+            'ProgressBar
+            If Form1.ProgressBar1.Value < 100 Then
+                Form1.ProgressBar1.Value += 1
+            End If
+        Next
+        Form1.RichTextBox4.Text = Form1.RichTextBox4.Text.TrimEnd(vbCrLf, vbLf)
+
+        'Save Contents to File (NorverelFile_OUT.dat)
+        Dim NorverelFile_OUT As String = Application.ExecutablePath
+        Dim NorverelFile_RemoveOut As Integer = NorverelFile_OUT.LastIndexOf("\") + 1
+        Dim NorverelFileNameOut As String = NorverelFile_OUT.Remove(NorverelFile_RemoveOut) + "NorverelFile_OUT.dat"
+        Dim NorverelOutFile As System.IO.StreamWriter
+        NorverelOutFile = My.Computer.FileSystem.OpenTextFileWriter(NorverelFileNameOut, False)
+        ' Write, not WriteLine, so the file ends without a trailing line break.
+        NorverelOutFile.Write(Form1.RichTextBox4.Text)
+        NorverelOutFile.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Returns the text after each match of Str1 up to the first match of Str2. Both are regex
+    ''' patterns. Source "&lt;b&gt;x&lt;/b&gt;&lt;b&gt;y&lt;/b&gt;" with "&lt;b&gt;" and
+    ''' "&lt;/b&gt;" gives {"x", "y"}. If Str1 never matches, the result is empty.
+    ''' </summary>
+    Private Function GetBetweenAll(ByVal Source As String, ByVal Str1 As String, ByVal Str2 As String) As String()
+        Dim Arr As New List(Of String)
+        Dim Parts As New List(Of String)
+        Parts.AddRange(System.Text.RegularExpressions.Regex.Split(Source, Str1))
+        ' The first part is the text before the first Str1, so it is dropped.
+        Parts.RemoveAt(0)
+        For Each Part As String In Parts
+            Arr.Add(System.Text.RegularExpressions.Regex.Split(Part, Str2)(0))
+            If Form1.ProgressBar1.Value < 100 Then
+                Form1.ProgressBar1.Value += 1
+            End If
+        Next
+        Return Arr.ToArray
+    End Function
+
+    Public Sub NorverelReadFile()
+        Form1.RichTextBox3.AppendText(Environment.NewLine)
+        Dim NorverelPath As String = Application.ExecutablePath.Remove(Application.ExecutablePath.LastIndexOf("\") + 1) + "NorverelFile_OUT.dat"
+        If System.IO.File.Exists(NorverelPath) = True Then
+            Dim MyFile As System.IO.StreamReader
+            MyFile = IO.File.OpenText(NorverelPath)
+            MyFile.Close()
+            Dim strAll() As String = System.IO.File.ReadAllLines(NorverelPath)
+            Dim MyArray As New ArrayList(1000)
+            For i = 0 To (strAll.GetUpperBound(0))
+                MyArray.Add(strAll(i))
+                Dim Index As Integer
+                Index = i + 1
+                Form1.RichTextBox3.SelectionFont = New Font("Arial", 9, FontStyle.Italic)
+                Form1.RichTextBox3.SelectionColor = System.Drawing.Color.FromArgb(184, 134, 11)
+                Form1.RichTextBox3.AppendText(String.Format(Index.ToString("D4") + "---" + strAll(i)) + Environment.NewLine)
+
+                'ProgressBar
+                If Form1.ProgressBar1.Value < 100 Then
+                    Form1.ProgressBar1.Value += 1
+                End If
+            Next
+        Else
+            MessageBox.Show("       The file (NorverelFile_OUT.dat) is missing;" + Environment.NewLine + "       Please add the file that contain Proxies, title it (NorverelFile_OUT.dat)," + Environment.NewLine + "       and run the Software again.", "Norverel Error Message", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Application.Exit()
+        End If
+    End Sub
+
+    Public Sub NorverelEndText()
+        Form1.RichTextBox3.SelectionFont = New Font("Arial Bold", 11, FontStyle.Bold)
+        Form1.RichTextBox3.SelectionColor = System.Drawing.Color.Tomato
+        Form1.RichTextBox3.AppendText("** Finished Proxies Scraping;" + Environment.NewLine)
+        Form1.RichTextBox3.SelectionFont = New Font("Arial Bold", 11, FontStyle.Bold)
+        Form1.RichTextBox3.SelectionColor = System.Drawing.Color.FromArgb(34, 139, 34)
+        Form1.RichTextBox3.AppendText("  (FInished at: " + String.Format("{0:F}", DateTime.Now) + ")")
+        Form1.RichTextBox3.AppendText(Environment.NewLine)
+        Form1.RichTextBox3.ScrollToCaret()
+
+        Form1.RichTextBox6.SelectionFont = New Font("Arial Bold", 9, FontStyle.Bold)
+        Form1.RichTextBox6.SelectionColor = System.Drawing.Color.Green
+        Form1.RichTextBox6.AppendText("Done... Proxy Lists are Ready in the Next Tab..." + Environment.NewLine)
+    End Sub
+
+    Public Sub NorverelReplaceCountry(ByVal NorverelCountryA As String)
+        Dim NorverelNewT = "*** " + NorverelCountryA + " ***"
+        Dim NorverelResult As Integer = 0
+        Dim Start As Integer = 0
+        Dim TextLength As Integer = Form1.RichTextBox1.TextLength
+        ' A reverse search finds the last occurrence, which bounds the loop. Find selects each
+        ' match, so setting SelectedText replaces it.
+        Dim NorverelLast As Integer = Form1.RichTextBox1.Find(NorverelCountryA, 0, TextLength, RichTextBoxFinds.Reverse)
+        While Start <= NorverelLast
+            NorverelResult = Form1.RichTextBox1.Find(NorverelCountryA, Start, TextLength, RichTextBoxFinds.None)
+            If NorverelResult >= 0 Then
+                Form1.RichTextBox1.SelectedText = NorverelNewT
+                Start = NorverelResult + 25
+                TextLength = Form1.RichTextBox1.TextLength
+            End If
+        End While
+    End Sub
+
+End Module
