@@ -26,6 +26,23 @@ Module NorverelProxyList
     Private NorverelArrayLength As Integer
     Dim NorverelCountry(10, 1000) As String 'Legth of Base Coordinates
 
+    'Mark a Country on the map PictureBox33
+    Public Sub DrawProxyLocations(ByVal NorverelCountryName As String)
+        For i = 0 To NorverelArrayLength - 1
+            If NorverelCountry(0, i) = NorverelCountryName Then
+                ' The coordinates are pixels of the map image, which PictureBox33 stretches.
+                Dim NorverelXY = NorverelCountry(1, i).Split(",")
+                Dim NorverelMap As PictureBox = Form1.PictureBox33
+                Dim x As Integer = CInt(NorverelXY(0)) * NorverelMap.Width \ NorverelMap.Image.Width
+                Dim y As Integer = CInt(NorverelXY(1)) * NorverelMap.Height \ NorverelMap.Image.Height
+                ' Drawn on the screen only, so the Refresh that starts LocateCountry clears it.
+                Using NorverelGraphics As Graphics = NorverelMap.CreateGraphics()
+                    NorverelGraphics.FillEllipse(Brushes.Red, x - 5, y - 5, 10, 10)
+                End Using
+            End If
+        Next
+    End Sub
+
 
     'Norverel Scripts
     Public Sub NorverelProxyScraper()
