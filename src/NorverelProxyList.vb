@@ -234,8 +234,8 @@ Module NorverelProxyList
         For i = 0 To Form1.RichTextBox1.Lines.Length() - 1
             ' Any four groups of 1 to 3 digits count as an address, e.g. 999.1.1.1.
             Dim IP = System.Text.RegularExpressions.Regex.Match(Form1.RichTextBox1.Lines(i), "[0-9]{1,3}\.[0-9]{1,3}\.[0-9]{1,3}\.[0-9]{1,3}", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
-            ' Only ports of 1 to 4 digits with a pipe on each side match.
-            Dim Port = System.Text.RegularExpressions.Regex.Match(Form1.RichTextBox1.Lines(i), "\|[0-9]{1,4}\|")
+            ' Only ports of 1 to 5 digits with a pipe on each side match.
+            Dim Port = System.Text.RegularExpressions.Regex.Match(Form1.RichTextBox1.Lines(i), "\|[0-9]{1,5}\|")
             Dim Cont = System.Text.RegularExpressions.Regex.Match(Form1.RichTextBox1.Lines(i), NorverelRegexString, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
             If IP.Success And Port.Success Then
                 Form1.RichTextBox2.SelectionColor = System.Drawing.Color.FromArgb(0, 0, 0)
