@@ -391,15 +391,18 @@ Module NorverelProxyList
         Dim NorverelResult As Integer = 0
         Dim Start As Integer = 0
         Dim TextLength As Integer = Form1.RichTextBox1.TextLength
-        ' A reverse search finds the last occurrence, which bounds the loop. Find selects each
-        ' match, so setting SelectedText replaces it.
+        ' A reverse search finds the last occurrence, which bounds the loop; the bound moves on as
+        ' each replacement lengthens the text. Each match is selected, so setting SelectedText
+        ' replaces it.
         Dim NorverelLast As Integer = Form1.RichTextBox1.Find(NorverelCountryA, 0, TextLength, RichTextBoxFinds.Reverse)
         While Start <= NorverelLast
             NorverelResult = Form1.RichTextBox1.Find(NorverelCountryA, Start, TextLength, RichTextBoxFinds.None)
             If NorverelResult >= 0 Then
+                Form1.RichTextBox1.Select(NorverelResult, NorverelCountryA.Length)
                 Form1.RichTextBox1.SelectedText = NorverelNewT
-                Start = NorverelResult + 25
+                Start = NorverelResult + NorverelNewT.Length
                 TextLength = Form1.RichTextBox1.TextLength
+                NorverelLast += NorverelNewT.Length - NorverelCountryA.Length
             End If
         End While
     End Sub

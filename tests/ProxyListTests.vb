@@ -63,8 +63,12 @@ Public Class ProxyListTests
                          End Using
                      End Function
 
+        ' Each place the last scrape's text names a ticked country is marked, however close together.
+        Dim scraped = String.Concat(Enumerable.Repeat("France" & vbLf, 4))
+        f.RichTextBox1.Text = scraped
         Tick(f, "France", "Japan")
         Raise(f.PictureBox8, "OnClick")
+        Assert.Equal(scraped.Replace("France", "*** France ***"), f.RichTextBox1.Text)
         Assert.True(marked(france))
         Assert.True(marked(japan))
         Assert.False(marked(brazil))
