@@ -11,19 +11,19 @@ Module NorverelLocateCountry
             Form1.ProgressBar1.Value = 5
         End If
 
-        Dim SelectedWebsites As String = ""
-        For Each CheckedWebsites In Form1.CheckedListBox1.CheckedItems
-            SelectedWebsites += CheckedWebsites.ToString + "|"
+        Dim SelectedCountries As String = ""
+        For Each CheckedCountry In Form1.CheckedListBox1.CheckedItems
+            SelectedCountries += CheckedCountry.ToString + "|"
         Next
         ' Closes the trailing bar so no empty entry appears, and the loop runs once even with
         ' nothing checked.
-        SelectedWebsites += "Norverel"
+        SelectedCountries += "Norverel"
 
-        Dim Line() As String = SelectedWebsites.Split("|"c)
+        Dim Countries() As String = SelectedCountries.Split("|"c)
 
-        For i = 0 To Line.Length - 1
-            NorverelReplaceCountry(Line(i))
-            DrawProxyLocations(Line(i))
+        For i = 0 To Countries.Length - 1
+            NorverelReplaceCountry(Countries(i))
+            DrawProxyLocations(Countries(i))
         Next
 
         Form1.ProgressBar1.Value = 100
