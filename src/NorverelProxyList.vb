@@ -4,7 +4,7 @@ Module NorverelProxyList
     Private NorverelRegexString As String
 
     'Load Strings from Resources
-    Private NorverelQuery
+    Private NorverelLineParts
     Public Sub GetDataFromRes() 'Load Countries' coordinates from Resources
         Dim resName As String = "World_Map_Coordinates"
         Dim resText As String = My.Resources.ResourceManager.GetObject(resName)
@@ -13,22 +13,22 @@ Module NorverelProxyList
         Form1.RichTextBox111.AppendText(resText)
         ' The array holds 1001 columns, so a resource of more than 1001 lines throws. Each line
         ' must hold a "|", or index 1 throws.
-        NorverelArrayLength = Form1.RichTextBox111.Lines.Count()
-        For i = 0 To NorverelArrayLength - 1
-            NorverelQuery = Form1.RichTextBox111.Lines(i).Split("|")
-            NorverelCountry(0, i) = NorverelQuery(0)
-            NorverelCountry(1, i) = NorverelQuery(1)
+        NorverelCountryCount = Form1.RichTextBox111.Lines.Count()
+        For i = 0 To NorverelCountryCount - 1
+            NorverelLineParts = Form1.RichTextBox111.Lines(i).Split("|")
+            NorverelCountry(0, i) = NorverelLineParts(0)
+            NorverelCountry(1, i) = NorverelLineParts(1)
             Form1.CheckedListBox1.Items.Add(NorverelCountry(0, i))
         Next
     End Sub
 
     'Declare Coordinates
-    Private NorverelArrayLength As Integer
+    Private NorverelCountryCount As Integer
     Dim NorverelCountry(10, 1000) As String 'Legth of Base Coordinates
 
     'Mark a Country on the map PictureBox33
     Public Sub DrawProxyLocations(ByVal NorverelCountryName As String)
-        For i = 0 To NorverelArrayLength - 1
+        For i = 0 To NorverelCountryCount - 1
             If NorverelCountry(0, i) = NorverelCountryName Then
                 ' The coordinates are pixels of the map image, which PictureBox33 stretches.
                 Dim NorverelXY = NorverelCountry(1, i).Split(",")
@@ -101,39 +101,39 @@ Module NorverelProxyList
 
     Public Sub NorverelScrapeWebsite()
         'Link list to scrape
-        Dim NorverelStrArray(29) As String
-        NorverelStrArray(0) = "http://samair.ru/proxy/type-01.htm"
-        NorverelStrArray(1) = "http://samair.ru/proxy/type-02.htm"
-        NorverelStrArray(2) = "http://samair.ru/proxy/type-03.htm"
-        NorverelStrArray(3) = "http://samair.ru/proxy/type-04.htm"
-        NorverelStrArray(4) = "http://samair.ru/proxy/type-05.htm"
-        NorverelStrArray(5) = "http://samair.ru/proxy/type-06.htm"
-        NorverelStrArray(6) = "http://samair.ru/proxy/type-07.htm"
-        NorverelStrArray(7) = "http://samair.ru/proxy/type-08.htm"
-        NorverelStrArray(8) = "http://samair.ru/proxy/type-09.htm"
-        NorverelStrArray(9) = "http://samair.ru/proxy/type-10.htm"
-        NorverelStrArray(10) = "http://samair.ru/proxy/type-11.htm"
-        NorverelStrArray(11) = "http://samair.ru/proxy/type-12.htm"
-        NorverelStrArray(12) = "http://samair.ru/proxy/type-13.htm"
-        NorverelStrArray(13) = "http://samair.ru/proxy/type-14.htm"
-        NorverelStrArray(14) = "http://samair.ru/proxy/type-15.htm"
-        NorverelStrArray(15) = "http://samair.ru/proxy/type-16.htm"
-        NorverelStrArray(16) = "http://samair.ru/proxy/type-17.htm"
-        NorverelStrArray(17) = "http://samair.ru/proxy/type-18.htm"
-        NorverelStrArray(18) = "http://samair.ru/proxy/type-19.htm"
-        NorverelStrArray(19) = "http://samair.ru/proxy/type-20.htm"
-        NorverelStrArray(20) = "http://samair.ru/proxy/type-21.htm"
-        NorverelStrArray(21) = "http://samair.ru/proxy/type-22.htm"
-        NorverelStrArray(22) = "http://samair.ru/proxy/type-23.htm"
-        NorverelStrArray(23) = "http://samair.ru/proxy/type-24.htm"
-        NorverelStrArray(24) = "http://samair.ru/proxy/type-25.htm"
-        NorverelStrArray(25) = "http://samair.ru/proxy/type-26.htm"
-        NorverelStrArray(26) = "http://samair.ru/proxy/type-27.htm"
-        NorverelStrArray(27) = "http://samair.ru/proxy/type-28.htm"
-        NorverelStrArray(28) = "http://samair.ru/proxy/type-29.htm"
-        NorverelStrArray(29) = "http://samair.ru/proxy/type-30.htm"
+        Dim NorverelLinks(29) As String
+        NorverelLinks(0) = "http://samair.ru/proxy/type-01.htm"
+        NorverelLinks(1) = "http://samair.ru/proxy/type-02.htm"
+        NorverelLinks(2) = "http://samair.ru/proxy/type-03.htm"
+        NorverelLinks(3) = "http://samair.ru/proxy/type-04.htm"
+        NorverelLinks(4) = "http://samair.ru/proxy/type-05.htm"
+        NorverelLinks(5) = "http://samair.ru/proxy/type-06.htm"
+        NorverelLinks(6) = "http://samair.ru/proxy/type-07.htm"
+        NorverelLinks(7) = "http://samair.ru/proxy/type-08.htm"
+        NorverelLinks(8) = "http://samair.ru/proxy/type-09.htm"
+        NorverelLinks(9) = "http://samair.ru/proxy/type-10.htm"
+        NorverelLinks(10) = "http://samair.ru/proxy/type-11.htm"
+        NorverelLinks(11) = "http://samair.ru/proxy/type-12.htm"
+        NorverelLinks(12) = "http://samair.ru/proxy/type-13.htm"
+        NorverelLinks(13) = "http://samair.ru/proxy/type-14.htm"
+        NorverelLinks(14) = "http://samair.ru/proxy/type-15.htm"
+        NorverelLinks(15) = "http://samair.ru/proxy/type-16.htm"
+        NorverelLinks(16) = "http://samair.ru/proxy/type-17.htm"
+        NorverelLinks(17) = "http://samair.ru/proxy/type-18.htm"
+        NorverelLinks(18) = "http://samair.ru/proxy/type-19.htm"
+        NorverelLinks(19) = "http://samair.ru/proxy/type-20.htm"
+        NorverelLinks(20) = "http://samair.ru/proxy/type-21.htm"
+        NorverelLinks(21) = "http://samair.ru/proxy/type-22.htm"
+        NorverelLinks(22) = "http://samair.ru/proxy/type-23.htm"
+        NorverelLinks(23) = "http://samair.ru/proxy/type-24.htm"
+        NorverelLinks(24) = "http://samair.ru/proxy/type-25.htm"
+        NorverelLinks(25) = "http://samair.ru/proxy/type-26.htm"
+        NorverelLinks(26) = "http://samair.ru/proxy/type-27.htm"
+        NorverelLinks(27) = "http://samair.ru/proxy/type-28.htm"
+        NorverelLinks(28) = "http://samair.ru/proxy/type-29.htm"
+        NorverelLinks(29) = "http://samair.ru/proxy/type-30.htm"
 
-        Dim upperBound As Integer = NorverelStrArray.Length() - 1
+        Dim upperBound As Integer = NorverelLinks.Length() - 1
         Dim divider = 6
         For i = 0 To upperBound
             Dim result As Double = CDbl(i) / CDbl(divider)
@@ -151,7 +151,7 @@ Module NorverelProxyList
             'ProgressBar
             Form1.RichTextBox6.AppendText("Holy SEO Proxy Scraper is checking List : " + CStr(i + 1) + Environment.NewLine)
             Form1.RichTextBox6.ScrollToCaret()
-            Form1.WebBrowser1.Navigate(NorverelStrArray(i))
+            Form1.WebBrowser1.Navigate(NorverelLinks(i))
             ' DoEvents lets the browser process its messages so ReadyState can reach Complete. The
             ' UI thread waits here until it does.
             While Form1.WebBrowser1.ReadyState <> WebBrowserReadyState.Complete
@@ -188,15 +188,15 @@ Module NorverelProxyList
         Form1.RichTextBox4.Clear()
 
         'Save Contents to File (NorverelFile_IN.dat) Part1
-        Dim NorverelFile_IN As String = Application.ExecutablePath
+        Dim NorverelExePath As String = Application.ExecutablePath
         ' Everything up to the last backslash is kept, so files sit beside the program.
         ' "folder\Tool.exe" gives "folder\NorverelFile_IN.dat".
-        Dim NorverelFile_Remove As Integer = NorverelFile_IN.LastIndexOf("\") + 1
-        Dim NorverelInName As String = NorverelFile_IN.Remove(NorverelFile_Remove) + "NorverelFile_IN.dat"
+        Dim NorverelFolderLength As Integer = NorverelExePath.LastIndexOf("\") + 1
+        Dim NorverelInName As String = NorverelExePath.Remove(NorverelFolderLength) + "NorverelFile_IN.dat"
         ' False overwrites the file instead of appending.
-        Dim NorverelOutInFile As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(NorverelInName, False)
-        NorverelOutInFile.WriteLine(Form1.RichTextBox1.Text)
-        NorverelOutInFile.Close()
+        Dim NorverelInFile As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(NorverelInName, False)
+        NorverelInFile.WriteLine(Form1.RichTextBox1.Text)
+        NorverelInFile.Close()
     End Sub
 
     Public Sub NorverelExtractFromFile()
@@ -236,13 +236,13 @@ Module NorverelProxyList
             Dim IP = System.Text.RegularExpressions.Regex.Match(Form1.RichTextBox1.Lines(i), "[0-9]{1,3}\.[0-9]{1,3}\.[0-9]{1,3}\.[0-9]{1,3}", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
             ' Only ports of 1 to 5 digits with a pipe on each side match.
             Dim Port = System.Text.RegularExpressions.Regex.Match(Form1.RichTextBox1.Lines(i), "\|[0-9]{1,5}\|")
-            Dim Cont = System.Text.RegularExpressions.Regex.Match(Form1.RichTextBox1.Lines(i), NorverelRegexString, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            Dim Country = System.Text.RegularExpressions.Regex.Match(Form1.RichTextBox1.Lines(i), NorverelRegexString, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
             If IP.Success And Port.Success Then
                 Form1.RichTextBox2.SelectionColor = System.Drawing.Color.FromArgb(0, 0, 0)
                 Dim NorverelPort As String = Port.Value.Replace("|", "")
                 Dim Temp2 As String = IP.Value + ":" + NorverelPort + ":Norverel Anonymous"
-                If Cont.Success Then
-                    Dim CleanCont As String = Temp2.Replace("Norverel Anonymous", Cont.Value)
+                If Country.Success Then
+                    Dim CleanCont As String = Temp2.Replace("Norverel Anonymous", Country.Value)
                     Form1.RichTextBox2.AppendText(CleanCont + Environment.NewLine)
                 End If
             End If
@@ -263,24 +263,24 @@ Module NorverelProxyList
         Form1.RichTextBox2.Text = Form1.RichTextBox2.Text.TrimEnd(vbCrLf, vbLf)
 
         'Adding The Numbers to the Text
-        Dim Temp3 As String
+        Dim NorverelLine As String
         Dim Index As Integer = 0
         Form1.RichTextBox3.AppendText(Environment.NewLine)
-        For Each Temp3 In Form1.RichTextBox2.Lines
+        For Each NorverelLine In Form1.RichTextBox2.Lines
             Index = Index + 1
             Form1.RichTextBox3.SelectionFont = New Font("Arial", 9, FontStyle.Italic)
             Form1.RichTextBox3.SelectionColor = System.Drawing.Color.FromArgb(184, 134, 11)
             ' D4 pads the running number, so 7 shows as "0007".
-            Form1.RichTextBox3.AppendText(String.Format(Index.ToString("D4") + "---" + Temp3) + Environment.NewLine)
+            Form1.RichTextBox3.AppendText(String.Format(Index.ToString("D4") + "---" + NorverelLine) + Environment.NewLine)
 
             ' Each line here has the form ip:port:country, so the split gives three parts.
             ' RichTextBox5 gets all three and RichTextBox7 only ip:port.
-            Dim NorverelTempText = (Temp3.Split(":"))
+            Dim NorverelParts = (NorverelLine.Split(":"))
 
-            Dim NorverelText As String = NorverelTempText(0) + ":" + NorverelTempText(1) + ":" + NorverelTempText(2)
+            Dim NorverelText As String = NorverelParts(0) + ":" + NorverelParts(1) + ":" + NorverelParts(2)
             Form1.RichTextBox5.AppendText(NorverelText + Environment.NewLine)
 
-            Dim NorverelProxy As String = NorverelTempText(0) + ":" + NorverelTempText(1)
+            Dim NorverelProxy As String = NorverelParts(0) + ":" + NorverelParts(1)
             Form1.RichTextBox7.AppendText(NorverelProxy + Environment.NewLine)
 
             Form1.RichTextBox3.ScrollToCaret()
@@ -313,34 +313,34 @@ Module NorverelProxyList
         Form1.RichTextBox4.Text = Form1.RichTextBox4.Text.TrimEnd(vbCrLf, vbLf)
 
         'Save Contents to File (NorverelFile_OUT.dat)
-        Dim NorverelFile_OUT As String = Application.ExecutablePath
-        Dim NorverelFile_RemoveOut As Integer = NorverelFile_OUT.LastIndexOf("\") + 1
-        Dim NorverelFileNameOut As String = NorverelFile_OUT.Remove(NorverelFile_RemoveOut) + "NorverelFile_OUT.dat"
+        Dim NorverelExePath As String = Application.ExecutablePath
+        Dim NorverelFolderLength As Integer = NorverelExePath.LastIndexOf("\") + 1
+        Dim NorverelOutName As String = NorverelExePath.Remove(NorverelFolderLength) + "NorverelFile_OUT.dat"
         Dim NorverelOutFile As System.IO.StreamWriter
-        NorverelOutFile = My.Computer.FileSystem.OpenTextFileWriter(NorverelFileNameOut, False)
+        NorverelOutFile = My.Computer.FileSystem.OpenTextFileWriter(NorverelOutName, False)
         ' Write, not WriteLine, so the file ends without a trailing line break.
         NorverelOutFile.Write(Form1.RichTextBox4.Text)
         NorverelOutFile.Close()
     End Sub
 
     ''' <summary>
-    ''' Returns the text after each match of Str1 up to the first match of Str2. Both are regex
-    ''' patterns. Source "&lt;b&gt;x&lt;/b&gt;&lt;b&gt;y&lt;/b&gt;" with "&lt;b&gt;" and
-    ''' "&lt;/b&gt;" gives {"x", "y"}. If Str1 never matches, the result is empty.
+    ''' Returns the text after each match of StartPattern up to the first match of EndPattern. Both
+    ''' are regex patterns. Source "&lt;b&gt;x&lt;/b&gt;&lt;b&gt;y&lt;/b&gt;" with "&lt;b&gt;" and
+    ''' "&lt;/b&gt;" gives {"x", "y"}. If StartPattern never matches, the result is empty.
     ''' </summary>
-    Private Function GetBetweenAll(ByVal Source As String, ByVal Str1 As String, ByVal Str2 As String) As String()
-        Dim Arr As New List(Of String)
+    Private Function GetBetweenAll(ByVal Source As String, ByVal StartPattern As String, ByVal EndPattern As String) As String()
+        Dim Found As New List(Of String)
         Dim Parts As New List(Of String)
-        Parts.AddRange(System.Text.RegularExpressions.Regex.Split(Source, Str1))
-        ' The first part is the text before the first Str1, so it is dropped.
+        Parts.AddRange(System.Text.RegularExpressions.Regex.Split(Source, StartPattern))
+        ' The first part is the text before the first StartPattern, so it is dropped.
         Parts.RemoveAt(0)
         For Each Part As String In Parts
-            Arr.Add(System.Text.RegularExpressions.Regex.Split(Part, Str2)(0))
+            Found.Add(System.Text.RegularExpressions.Regex.Split(Part, EndPattern)(0))
             If Form1.ProgressBar1.Value < 100 Then
                 Form1.ProgressBar1.Value += 1
             End If
         Next
-        Return Arr.ToArray
+        Return Found.ToArray
     End Function
 
     Public Sub NorverelReadFile()
@@ -350,15 +350,15 @@ Module NorverelProxyList
             Dim MyFile As System.IO.StreamReader
             MyFile = IO.File.OpenText(NorverelPath)
             MyFile.Close()
-            Dim strAll() As String = System.IO.File.ReadAllLines(NorverelPath)
+            Dim NorverelLines() As String = System.IO.File.ReadAllLines(NorverelPath)
             Dim MyArray As New ArrayList(1000)
-            For i = 0 To (strAll.GetUpperBound(0))
-                MyArray.Add(strAll(i))
+            For i = 0 To (NorverelLines.GetUpperBound(0))
+                MyArray.Add(NorverelLines(i))
                 Dim Index As Integer
                 Index = i + 1
                 Form1.RichTextBox3.SelectionFont = New Font("Arial", 9, FontStyle.Italic)
                 Form1.RichTextBox3.SelectionColor = System.Drawing.Color.FromArgb(184, 134, 11)
-                Form1.RichTextBox3.AppendText(String.Format(Index.ToString("D4") + "---" + strAll(i)) + Environment.NewLine)
+                Form1.RichTextBox3.AppendText(String.Format(Index.ToString("D4") + "---" + NorverelLines(i)) + Environment.NewLine)
 
                 'ProgressBar
                 If Form1.ProgressBar1.Value < 100 Then
@@ -386,23 +386,23 @@ Module NorverelProxyList
         Form1.RichTextBox6.AppendText("Done... Proxy Lists are Ready in the Next Tab..." + Environment.NewLine)
     End Sub
 
-    Public Sub NorverelReplaceCountry(ByVal NorverelCountryA As String)
-        Dim NorverelNewT = "*** " + NorverelCountryA + " ***"
+    Public Sub NorverelReplaceCountry(ByVal NorverelCountryName As String)
+        Dim NorverelNewText = "*** " + NorverelCountryName + " ***"
         Dim NorverelResult As Integer = 0
         Dim Start As Integer = 0
         Dim TextLength As Integer = Form1.RichTextBox1.TextLength
         ' A reverse search finds the last occurrence, which bounds the loop; the bound moves on as
         ' each replacement lengthens the text. Each match is selected, so setting SelectedText
         ' replaces it.
-        Dim NorverelLast As Integer = Form1.RichTextBox1.Find(NorverelCountryA, 0, TextLength, RichTextBoxFinds.Reverse)
+        Dim NorverelLast As Integer = Form1.RichTextBox1.Find(NorverelCountryName, 0, TextLength, RichTextBoxFinds.Reverse)
         While Start <= NorverelLast
-            NorverelResult = Form1.RichTextBox1.Find(NorverelCountryA, Start, TextLength, RichTextBoxFinds.None)
+            NorverelResult = Form1.RichTextBox1.Find(NorverelCountryName, Start, TextLength, RichTextBoxFinds.None)
             If NorverelResult >= 0 Then
-                Form1.RichTextBox1.Select(NorverelResult, NorverelCountryA.Length)
-                Form1.RichTextBox1.SelectedText = NorverelNewT
-                Start = NorverelResult + NorverelNewT.Length
+                Form1.RichTextBox1.Select(NorverelResult, NorverelCountryName.Length)
+                Form1.RichTextBox1.SelectedText = NorverelNewText
+                Start = NorverelResult + NorverelNewText.Length
                 TextLength = Form1.RichTextBox1.TextLength
-                NorverelLast += NorverelNewT.Length - NorverelCountryA.Length
+                NorverelLast += NorverelNewText.Length - NorverelCountryName.Length
             End If
         End While
     End Sub
