@@ -6,8 +6,7 @@ Module NorverelProxyList
     'Load Strings from Resources
     Private NorverelLineParts
     Public Sub GetDataFromRes() 'Load Countries' coordinates from Resources
-        Dim resName As String = "World_Map_Coordinates"
-        Dim resText As String = My.Resources.ResourceManager.GetObject(resName)
+        Dim resText As String = My.Resources.ResourceManager.GetObject("World_Map_Coordinates")
         ' AppendText adds to what is already there, so a second call re-reads the earlier lines
         ' and lists the countries twice.
         Form1.RichTextBox111.AppendText(resText)
@@ -136,14 +135,8 @@ Module NorverelProxyList
         Dim upperBound As Integer = NorverelLinks.Length() - 1
         Dim divider = 6
         For i = 0 To upperBound
-            Dim result As Double = CDbl(i) / CDbl(divider)
-            Dim intResult As Integer? = i / divider
-            Dim dblResult As Double? = intResult
-            ' VB "/" divides as floating point and the Integer? assignment rounds, so this is true
-            ' only when i is a multiple of 6. For i = 0 to 29 that is 0, 6, 12, 18 and 24, five
-            ' calls in all.
-            Dim isTick As Boolean? = (result = dblResult)
-            If isTick = True Then
+            ' For i = 0 to 29 that is 0, 6, 12, 18 and 24, five calls in all.
+            If i Mod divider = 0 Then
                 'It's a multiple
                 NorverelNavigate.StartNorverelNavigate()
             End If
@@ -240,10 +233,8 @@ Module NorverelProxyList
             If IP.Success And Port.Success Then
                 Form1.RichTextBox2.SelectionColor = System.Drawing.Color.FromArgb(0, 0, 0)
                 Dim NorverelPort As String = Port.Value.Replace("|", "")
-                Dim Temp2 As String = IP.Value + ":" + NorverelPort + ":Norverel Anonymous"
                 If Country.Success Then
-                    Dim CleanCont As String = Temp2.Replace("Norverel Anonymous", Country.Value)
-                    Form1.RichTextBox2.AppendText(CleanCont + Environment.NewLine)
+                    Form1.RichTextBox2.AppendText(IP.Value + ":" + NorverelPort + ":" + Country.Value + Environment.NewLine)
                 End If
             End If
 
@@ -275,7 +266,7 @@ Module NorverelProxyList
 
             ' Each line here has the form ip:port:country, so the split gives three parts.
             ' RichTextBox5 gets all three and RichTextBox7 only ip:port.
-            Dim NorverelParts = (NorverelLine.Split(":"))
+            Dim NorverelParts = NorverelLine.Split(":")
 
             Dim NorverelText As String = NorverelParts(0) + ":" + NorverelParts(1) + ":" + NorverelParts(2)
             Form1.RichTextBox5.AppendText(NorverelText + Environment.NewLine)
@@ -296,13 +287,10 @@ Module NorverelProxyList
         Form1.RichTextBox3.AppendText(Environment.NewLine)
 
         'Copy non-empty Proxy lines to Richtextbox4
-        Dim Counter As Integer = 0
         Dim i2 As Integer = 0
         For i2 = 0 To Form1.RichTextBox2.Lines.Length - 1
             If Form1.RichTextBox2.Lines(i2).Length > 0 Then
-                ' Counter stays 0, so Right returns the whole line and non-empty lines are copied
-                ' unchanged.
-                Form1.RichTextBox4.AppendText(CStr(Right(Form1.RichTextBox2.Lines(i2), Form1.RichTextBox2.Lines(i2).Length - Counter)) + Environment.NewLine)
+                Form1.RichTextBox4.AppendText(Form1.RichTextBox2.Lines(i2) + Environment.NewLine)
             End If
 
             'ProgressBar
@@ -347,13 +335,8 @@ Module NorverelProxyList
         Form1.RichTextBox3.AppendText(Environment.NewLine)
         Dim NorverelPath As String = Application.ExecutablePath.Remove(Application.ExecutablePath.LastIndexOf("\") + 1) + "NorverelFile_OUT.dat"
         If System.IO.File.Exists(NorverelPath) = True Then
-            Dim MyFile As System.IO.StreamReader
-            MyFile = IO.File.OpenText(NorverelPath)
-            MyFile.Close()
             Dim NorverelLines() As String = System.IO.File.ReadAllLines(NorverelPath)
-            Dim MyArray As New ArrayList(1000)
-            For i = 0 To (NorverelLines.GetUpperBound(0))
-                MyArray.Add(NorverelLines(i))
+            For i = 0 To NorverelLines.GetUpperBound(0)
                 Dim Index As Integer
                 Index = i + 1
                 Form1.RichTextBox3.SelectionFont = New Font("Arial", 9, FontStyle.Italic)
