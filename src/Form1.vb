@@ -7,7 +7,7 @@ Public Class Form1
     ''' </summary>
     Public Property PictureBox1abStatus As String = "Select All"
     Dim myFont As New Font("Microsoft Sans Serif", 11, FontStyle.Regular)
-    Dim myFontBold As New Font("Microsoft Sans Serif", 12, Drawing.FontStyle.Underline)
+    Dim myFontUnderline As New Font("Microsoft Sans Serif", 12, Drawing.FontStyle.Underline)
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -31,7 +31,7 @@ Public Class Form1
         Me.Text = "Brightmark Proxy Scraper - Version " & versionInfo
         ' 'Get & Show Application Version' ENDS Successfully 
 
-        ' Norverel 1=Get Proxy DataList from Resources
+        ' Get the Country List from Resources
         NorverelProxyList.GetDataFromRes()
 
         ' The designer gives these buttons no Image, so calling each MouseLeave handler here loads
@@ -79,7 +79,7 @@ Public Class Form1
         ''''''''''''''''' label.forecolor SetBold WithUnderline when mouse_hover On a lable in ToolTipHelp Tab > Not in USE''''''''''''''''''
         Dim lbl As Label = DirectCast(sender, Label)
         lbl.ForeColor = Color.Purple
-        lbl.Font = myFontBold
+        lbl.Font = myFontUnderline
 
     End Sub
 
@@ -278,7 +278,7 @@ Public Class Form1
             NorverelArrangeTabs.NorverelArrangeTab1() ' Arrange Tab1 - Proxies
 
         Else
-            'We are NOT OnLine : Show a Message to Let the Patient knows
+            'We are NOT OnLine : Show a Message to Let the User know
             MessageBox.Show("You're not connected to a network!", "Brightmark Proxy Scraper", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         End If
@@ -296,10 +296,10 @@ Public Class Form1
     ' Here The Next SUBs is picturebox4 BUTTON FUNCTIONS ( Click ) 
     Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
 
-        ' Navigate To URL HereWhereToCheckForNewVersion
-        Dim HereWhereToCheckForNewVersion As String = "http://www.brightmark.example/"
+        ' Navigate To the Site's URL
+        Dim SiteAddress As String = "http://www.brightmark.example/"
         ' Process.Start with a web address opens it in the user's default browser.
-        System.Diagnostics.Process.Start(HereWhereToCheckForNewVersion)
+        System.Diagnostics.Process.Start(SiteAddress)
 
 
     End Sub
